@@ -77,6 +77,7 @@ Partial Public Class frmMain
             ' Rib r starts after r bays and r − 1 earlier ribs, measured from the inner edge.
             e.Graphics.DrawRectangle(p, (pctPannello.Width - (numLarghezzaPannello.Value - numLarghezzaCordolatureVerticali.Value * 2) * f) / 2 + r * lP * f + (r - 1) * numLarghezzaNervatureVerticali.Value * f, (pctPannello.Height - (numAltezzaPannello.Value - numLarghezzaCordolatureOrizzontali.Value * 2) * f) / 2, numLarghezzaNervatureVerticali.Value * f, (numAltezzaPannello.Value - numLarghezzaCordolatureOrizzontali.Value * 2) * f)
         Next
+        p.Dispose()
 
     End Sub
 

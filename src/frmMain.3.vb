@@ -126,6 +126,8 @@ Partial Public Class frmMain
         Dim doc As New Document(PageSize.A4, 36, 36, 36, 36)
         ' FileMode.Create overwrites an existing file with the same name.
         Dim writer As PdfWriter = PdfWriter.GetInstance(doc, New FileStream(SaveFileDialog.FileName, FileMode.Create))
+        ' Whatever fails from here on, the Finally below still closes the document and its file.
+        Try
 
         Dim cb As PdfContentByte
         Dim larghezza, altezza As Integer
@@ -409,8 +411,10 @@ Partial Public Class frmMain
             doc.Add(New Paragraph(testoIN, FontFactory.GetFont(FontFactory.HELVETICA, 12)))
 
         End If
-        ' Closing the document writes the PDF and closes the file stream.
-        doc.Close()
+        Finally
+            ' Closing the document writes the PDF and closes the file stream.
+            doc.Close()
+        End Try
     End Sub
 #End Region
 

@@ -170,22 +170,27 @@ Partial Public Class frmMain
 
     Private Sub chkUni1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUni1.CheckedChanged
         Strato1()
+        If Start = True Then Trasmittanza()
     End Sub
 
     Private Sub chkUni2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUni2.CheckedChanged
         Strato2()
+        If Start = True Then Trasmittanza()
     End Sub
 
     Private Sub chkUni3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUni3.CheckedChanged
         Strato3()
+        If Start = True Then Trasmittanza()
     End Sub
 
     Private Sub chkuni4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkuni4.CheckedChanged
         Strato4()
+        If Start = True Then Trasmittanza()
     End Sub
 
     Private Sub chkUni5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUni5.CheckedChanged
         Strato5()
+        If Start = True Then Trasmittanza()
     End Sub
 
     ''' <summary>
@@ -382,20 +387,24 @@ Partial Public Class frmMain
         ' Recalculates first so the report reflects the current inputs even if no change event
         ' fired.
         Trasmittanza()
-        SaveFileDialog.ShowDialog()
+        If SaveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The handler is armed only after the dialog, so only errors from Salva are caught. They
-        ' end the click at label 10 with no message.
+        ' end the click at label 10 with a message.
         On Error GoTo 10
         Salva()
+        Exit Sub
 10:
+        MsgBox("Salvataggio non riuscito: " & Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub butSalva2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butSalva2.Click
         Trasmittanza()
-        SaveFileDialog.ShowDialog()
+        If SaveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         On Error GoTo 10
         Salva()
+        Exit Sub
 10:
+        MsgBox("Salvataggio non riuscito: " & Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 
     Private Sub butCalcola1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCalcola1.Click

@@ -1814,7 +1814,7 @@ Partial Class frmMain
         '
         Me.SaveFileDialog.DefaultExt = "pdf"
         Me.SaveFileDialog.FileName = "Documento.pdf"
-        Me.SaveFileDialog.Filter = """File pdf"" (*.pdf)|*.pdf"""
+        Me.SaveFileDialog.Filter = "File pdf (*.pdf)|*.pdf"
         '
         'grpAcustica
         '

@@ -153,6 +153,23 @@ Public Class FrmMainTests
         Return s
     End Function
 
+    ' Clicks the button and answers each modal window it opens, in turn, with that window's
+    ' accept (True) or cancel (False) button; returns how many windows were opened.
+    Private Shared Function Clic(pulsante As Button, ParamArray risposte() As Boolean) As Integer
+        Dim aperte As New List(Of Form)
+        Using t As New Timer() With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Modal AndAlso Not aperte.Contains(o))
+                                   If d Is Nothing Then Return
+                                   aperte.Add(d)
+                                   If aperte.Count <= risposte.Length AndAlso risposte(aperte.Count - 1) Then d.AcceptButton.PerformClick() Else d.CancelButton.PerformClick()
+                               End Sub
+            t.Start()
+            pulsante.PerformClick()
+        End Using
+        Return aperte.Count
+    End Function
+
     <Fact>
     Public Sub ReportPdf_Salva()
         Using f = Apri()
@@ -160,6 +177,23 @@ Public Class FrmMainTests
             Assert.True(pdf.NumberOfPages > 0)
             Assert.Equal("File Output Trasmittanza", pdf.Info("Title"))
             Assert.Contains("(Limite superiore della resistenza termica totale: 2,677mqK/W)", Testo(pdf))
+
+            ' Cancel in the dialog writes nothing.
+            Dim nome = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
+            f.SaveFileDialog.FileName = nome
+            Assert.Equal(1, Clic(f.butSalva1, False))
+            Assert.False(File.Exists(nome))
+            ' A file held open elsewhere can't be written: a message follows the dialog.
+            f.SaveFileDialog.OverwritePrompt = False
+            Using occupato As New FileStream(nome, FileMode.Create, FileAccess.ReadWrite, FileShare.None)
+                Assert.Equal(2, Clic(f.butSalva1, True, True))
+            End Using
+
+            ' A layer with no lambda fails the report halfway; the file is still closed.
+            f.cmbStrato3.SelectedItem = "Altro"
+            f.txtLambda3.Text = ""
+            Assert.Throws(Of TargetInvocationException)(Function() Report(f))
+            Assert.True(New PdfReader(f.SaveFileDialog.FileName).NumberOfPages > 0)
         End Using
     End Sub
 
