@@ -11,13 +11,11 @@ Partial Public Class frmMain
 
 #Region "Passaggi del Form"
     Private Sub Acustica()
-        Dim StratoAcustica, ProvinciaAcustica, MaterialeAcustica, MaterialeProvinciaAcustica As String
         Dim densita1, densita2, densita3, densita4 As Double
 
         'Pannello Acustica
-        StratoAcustica = cmbStrato1.Text
         ' Any text outside the listed items falls back to the lowest density of that layer's list.
-        Select Case StratoAcustica
+        Select Case cmbStrato1.Text
             Case "Cls pareti interne 2000 kg/mc"
                 densita1 = 2000
             Case "Cls pareti interne 2200 kg/mc"
@@ -28,8 +26,7 @@ Partial Public Class frmMain
                 densita1 = 2000
         End Select
 
-        ProvinciaAcustica = cmbStrato2.Text
-        Select Case ProvinciaAcustica
+        Select Case cmbStrato2.Text
             Case "Polistirene espanso 15 kg/mc"
                 densita2 = 15
             Case "Polistirene espanso 20 kg/mc"
@@ -42,8 +39,7 @@ Partial Public Class frmMain
                 densita2 = 15
         End Select
 
-        MaterialeAcustica = cmbStrato3.Text
-        Select Case MaterialeAcustica
+        Select Case cmbStrato3.Text
             Case "Polistirene espanso 15 kg/mc"
                 densita3 = 15
             Case "Polistirene espanso 20 kg/mc"
@@ -56,8 +52,7 @@ Partial Public Class frmMain
                 densita3 = 15
         End Select
 
-        MaterialeProvinciaAcustica = cmbStrato4.Text
-        Select Case MaterialeProvinciaAcustica
+        Select Case cmbStrato4.Text
             Case "Cls pareti esterne 2000 kg/mc"
                 densita4 = 2000
             Case "Cls pareti esterne 2200 kg/mc"
